@@ -49,7 +49,7 @@ Partial Friend Class Form1
 	Private Volts As Single
 	Private comb As Decimal
 	Private I As Short
-	Private workstr As New Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString(255)
+	Private workstr As New System.Text.StringBuilder(255)
 	Private result As Short
 	Private State0, State1 As Byte
 	Private Counter As Byte
@@ -60,8 +60,8 @@ Partial Friend Class Form1
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		' The one 255-character buffer is reused for every string the DLL returns, so each is
 		' copied to a label before the next call.
-		result = USBm_Version(workstr.Value)
-		lblVer.Text = workstr.Value
+		result = USBm_Version(workstr)
+		lblVer.Text = workstr.ToString()
 		lblVerNum.Text = CStr(result)
 		' Look for USBm device
 		Call USBm_FindDevices()
@@ -69,13 +69,13 @@ Partial Friend Class Form1
 			DeviceStatus.Text = "USB Device Found"
 			' FromOle takes BGR order, so &H1FF00 is green and &H1FF is red.
 			DeviceStatus.BackColor = ColorTranslator.FromOle(&H1FF00)
-			result = USBm_DeviceMfr(0, workstr.Value)
-			Manufact.Text = "Made by: " & Hex(USBm_DeviceVID(0)) & ": " & workstr.Value
-			result = USBm_DeviceProd(0, workstr.Value)
-			Device.Text = Hex(USBm_DevicePID(0)) & ": " & workstr.Value
+			result = USBm_DeviceMfr(0, workstr)
+			Manufact.Text = "Made by: " & Hex(USBm_DeviceVID(0)) & ": " & workstr.ToString()
+			result = USBm_DeviceProd(0, workstr)
+			Device.Text = Hex(USBm_DevicePID(0)) & ": " & workstr.ToString()
 			DevVersion.Text = Hex(USBm_DeviceDID(0))
-			result = USBm_DeviceSer(0, workstr.Value)
-			Serial.Text = workstr.Value
+			result = USBm_DeviceSer(0, workstr)
+			Serial.Text = workstr.ToString()
 			State0 = &H0
 			State1 = &H0
 			Call USBm_WriteA(0, State0)

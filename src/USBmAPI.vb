@@ -32,12 +32,12 @@ Module USBmAPI
     ''' Declare without a charset modifier marshals strings as ANSI, so non-ANSI characters from the
     ''' device are not kept.
     ''' </summary>
-    Declare Function USBm_DeviceMfr Lib "USBm.dll" (ByVal device As Byte, ByRef manufacturer As String) As Short
-    Declare Function USBm_DeviceProd Lib "USBm.dll" (ByVal device As Byte, ByRef product As String) As Short
-    Declare Function USBm_DeviceSer Lib "USBm.dll" (ByVal device As Byte, ByRef product As String) As Short
-    Declare Function USBm_RecentError Lib "USBm.dll" (ByRef errorstring As String) As Short
+    Declare Function USBm_DeviceMfr Lib "USBm.dll" (ByVal device As Byte, ByVal manufacturer As System.Text.StringBuilder) As Short
+    Declare Function USBm_DeviceProd Lib "USBm.dll" (ByVal device As Byte, ByVal product As System.Text.StringBuilder) As Short
+    Declare Function USBm_DeviceSer Lib "USBm.dll" (ByVal device As Byte, ByVal product As System.Text.StringBuilder) As Short
+    Declare Function USBm_RecentError Lib "USBm.dll" (ByVal errorstring As System.Text.StringBuilder) As Short
     Declare Function USBm_ClearRecentError Lib "USBm.dll" () As Short
-    Declare Function USBm_DebugString Lib "USBm.dll" (ByRef debugstrng As String) As Short
+    Declare Function USBm_DebugString Lib "USBm.dll" (ByVal debugstrng As System.Text.StringBuilder) As Short
     ''' <summary>
     ''' ByRef Byte passes the address of the caller's byte, and the DLL reads or writes through that
     ''' address.
@@ -47,9 +47,9 @@ Module USBmAPI
     Declare Function USBm_SetReadTimeout Lib "USBm.dll" (ByVal timeout As Short) As Short
     Declare Function USBm_FindDevices Lib "USBm.dll" () As Short
     Declare Function USBm_CloseDevice Lib "USBm.dll" (ByVal device As Byte) As Short
-    Declare Function USBm_Copyright Lib "USBm.dll" (ByRef copyrightstring As String) As Short
-    Declare Function USBm_About Lib "USBm.dll" (ByRef errorstring As String) As Short
-    Declare Function USBm_Version Lib "USBm.dll" (ByRef versionstring As String) As Short
+    Declare Function USBm_Copyright Lib "USBm.dll" (ByVal copyrightstring As System.Text.StringBuilder) As Short
+    Declare Function USBm_About Lib "USBm.dll" (ByVal errorstring As System.Text.StringBuilder) As Short
+    Declare Function USBm_Version Lib "USBm.dll" (ByVal versionstring As System.Text.StringBuilder) As Short
     Declare Function USBm_InitPorts Lib "USBm.dll" (ByVal device As Byte) As Short
     Declare Function USBm_WriteA Lib "USBm.dll" (ByVal device As Byte, ByVal data As Byte) As Short
     Declare Function USBm_WriteB Lib "USBm.dll" (ByVal device As Byte, ByVal data As Byte) As Short
