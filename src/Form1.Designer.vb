@@ -136,7 +136,7 @@ Partial Class Form1
         Me.Channel1.Location = New System.Drawing.Point(56, 216)
         Me.Channel1.Name = "Channel1"
         Me.Channel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel1.Size = New System.Drawing.Size(100, 20)
+        Me.Channel1.Size = New System.Drawing.Size(100, 25)
         Me.Channel1.TabIndex = 13
         Me.Channel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -192,7 +192,7 @@ Partial Class Form1
         Me.Channel0.Location = New System.Drawing.Point(56, 184)
         Me.Channel0.Name = "Channel0"
         Me.Channel0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel0.Size = New System.Drawing.Size(100, 20)
+        Me.Channel0.Size = New System.Drawing.Size(100, 25)
         Me.Channel0.TabIndex = 9
         Me.Channel0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -431,7 +431,7 @@ Partial Class Form1
         Me.Channel5.Location = New System.Drawing.Point(56, 344)
         Me.Channel5.Name = "Channel5"
         Me.Channel5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel5.Size = New System.Drawing.Size(100, 20)
+        Me.Channel5.Size = New System.Drawing.Size(100, 25)
         Me.Channel5.TabIndex = 27
         Me.Channel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -445,7 +445,7 @@ Partial Class Form1
         Me.Channel4.Location = New System.Drawing.Point(56, 312)
         Me.Channel4.Name = "Channel4"
         Me.Channel4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel4.Size = New System.Drawing.Size(100, 20)
+        Me.Channel4.Size = New System.Drawing.Size(100, 25)
         Me.Channel4.TabIndex = 28
         Me.Channel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -459,7 +459,7 @@ Partial Class Form1
         Me.Channel3.Location = New System.Drawing.Point(56, 280)
         Me.Channel3.Name = "Channel3"
         Me.Channel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel3.Size = New System.Drawing.Size(100, 20)
+        Me.Channel3.Size = New System.Drawing.Size(100, 25)
         Me.Channel3.TabIndex = 29
         Me.Channel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -473,7 +473,7 @@ Partial Class Form1
         Me.Channel2.Location = New System.Drawing.Point(56, 248)
         Me.Channel2.Name = "Channel2"
         Me.Channel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel2.Size = New System.Drawing.Size(100, 20)
+        Me.Channel2.Size = New System.Drawing.Size(100, 25)
         Me.Channel2.TabIndex = 30
         Me.Channel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -487,7 +487,7 @@ Partial Class Form1
         Me.Channel7.Location = New System.Drawing.Point(56, 408)
         Me.Channel7.Name = "Channel7"
         Me.Channel7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel7.Size = New System.Drawing.Size(100, 20)
+        Me.Channel7.Size = New System.Drawing.Size(100, 25)
         Me.Channel7.TabIndex = 31
         Me.Channel7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -501,7 +501,7 @@ Partial Class Form1
         Me.Channel6.Location = New System.Drawing.Point(56, 376)
         Me.Channel6.Name = "Channel6"
         Me.Channel6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Channel6.Size = New System.Drawing.Size(100, 20)
+        Me.Channel6.Size = New System.Drawing.Size(100, 25)
         Me.Channel6.TabIndex = 32
         Me.Channel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -510,7 +510,7 @@ Partial Class Form1
         Me.TimeInfo.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TimeInfo.Location = New System.Drawing.Point(502, 8)
         Me.TimeInfo.Name = "TimeInfo"
-        Me.TimeInfo.Size = New System.Drawing.Size(64, 12)
+        Me.TimeInfo.Size = New System.Drawing.Size(64, 16)
         Me.TimeInfo.TabIndex = 34
         Me.TimeInfo.Text = "TimeInfo"
         Me.TimeInfo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -524,7 +524,7 @@ Partial Class Form1
         Me.Label12.Location = New System.Drawing.Point(456, 8)
         Me.Label12.Name = "Label12"
         Me.Label12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label12.Size = New System.Drawing.Size(45, 12)
+        Me.Label12.Size = New System.Drawing.Size(45, 16)
         Me.Label12.TabIndex = 35
         Me.Label12.Text = "Time:"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -539,7 +539,7 @@ Partial Class Form1
         Me.Label13.Location = New System.Drawing.Point(456, 30)
         Me.Label13.Name = "Label13"
         Me.Label13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label13.Size = New System.Drawing.Size(96, 12)
+        Me.Label13.Size = New System.Drawing.Size(96, 16)
         Me.Label13.TabIndex = 37
         Me.Label13.Text = "Scan Period (S):"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -632,7 +632,7 @@ Partial Class Form1
         Me.Label14.Location = New System.Drawing.Point(456, 75)
         Me.Label14.Name = "Label14"
         Me.Label14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label14.Size = New System.Drawing.Size(96, 12)
+        Me.Label14.Size = New System.Drawing.Size(96, 16)
         Me.Label14.TabIndex = 50
         Me.Label14.Text = "Reference (V):"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
