@@ -34,7 +34,7 @@ Module USBmAPI
     ''' </summary>
     Declare Function USBm_DeviceMfr Lib "USBm.dll" (ByVal device As Byte, ByVal manufacturer As System.Text.StringBuilder) As Short
     Declare Function USBm_DeviceProd Lib "USBm.dll" (ByVal device As Byte, ByVal product As System.Text.StringBuilder) As Short
-    Declare Function USBm_DeviceSer Lib "USBm.dll" (ByVal device As Byte, ByVal product As System.Text.StringBuilder) As Short
+    Declare Function USBm_DeviceSer Lib "USBm.dll" (ByVal device As Byte, ByVal serial As System.Text.StringBuilder) As Short
     Declare Function USBm_RecentError Lib "USBm.dll" (ByVal errorstring As System.Text.StringBuilder) As Short
     Declare Function USBm_ClearRecentError Lib "USBm.dll" () As Short
     Declare Function USBm_DebugString Lib "USBm.dll" (ByVal debugstrng As System.Text.StringBuilder) As Short
@@ -48,7 +48,7 @@ Module USBmAPI
     Declare Function USBm_FindDevices Lib "USBm.dll" () As Short
     Declare Function USBm_CloseDevice Lib "USBm.dll" (ByVal device As Byte) As Short
     Declare Function USBm_Copyright Lib "USBm.dll" (ByVal copyrightstring As System.Text.StringBuilder) As Short
-    Declare Function USBm_About Lib "USBm.dll" (ByVal errorstring As System.Text.StringBuilder) As Short
+    Declare Function USBm_About Lib "USBm.dll" (ByVal aboutstring As System.Text.StringBuilder) As Short
     Declare Function USBm_Version Lib "USBm.dll" (ByVal versionstring As System.Text.StringBuilder) As Short
     Declare Function USBm_InitPorts Lib "USBm.dll" (ByVal device As Byte) As Short
     Declare Function USBm_WriteA Lib "USBm.dll" (ByVal device As Byte, ByVal data As Byte) As Short

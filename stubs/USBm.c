@@ -55,9 +55,9 @@ short USBm_DeviceProd(unsigned char device, char *product)
     return fill(device, product, "U421 stand-in");
 }
 
-short USBm_DeviceSer(unsigned char device, char *product)
+short USBm_DeviceSer(unsigned char device, char *serial)
 {
-    return fill(device, product, "STAND-IN-0001");
+    return fill(device, serial, "STAND-IN-0001");
 }
 
 short USBm_WriteA(unsigned char device, unsigned char data)
