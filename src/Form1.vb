@@ -149,7 +149,7 @@ Partial Friend Class Form1
 		' Ref 4.096 gives 2.04800.
 		comb = CDec(dataarray(0) * &H100 + dataarray(1))
 		Channel0.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH0on.CheckState = 0 Then
+		If CH0on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			' Blacks out the point this channel drew in this column on the previous sweep, using
@@ -162,7 +162,7 @@ Partial Friend Class Form1
 		End If
 		comb = CDec(dataarray(2) * &H100 + dataarray(3))
 		Channel1.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH1on.CheckState = 0 Then
+		If CH1on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(1, x), Color.Black)
@@ -171,7 +171,7 @@ Partial Friend Class Form1
 		End If
 		comb = CDec(dataarray(4) * &H100 + dataarray(5))
 		Channel2.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH2on.CheckState = 0 Then
+		If CH2on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(2, x), Color.Black)
@@ -181,7 +181,7 @@ Partial Friend Class Form1
 		Call USBm_SPIMaster(0, 6, dataarray(0))
 		comb = CDec(dataarray(0) * &H100 + dataarray(1))
 		Channel3.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH3on.CheckState = 0 Then
+		If CH3on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(3, x), Color.Black)
@@ -190,7 +190,7 @@ Partial Friend Class Form1
 		End If
 		comb = CDec(dataarray(2) * &H100 + dataarray(3))
 		Channel4.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH4on.CheckState = 0 Then
+		If CH4on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(4, x), Color.Black)
@@ -199,7 +199,7 @@ Partial Friend Class Form1
 		End If
 		comb = CDec(dataarray(4) * &H100 + dataarray(5))
 		Channel5.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH5on.CheckState = 0 Then
+		If CH5on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(5, x), Color.Black)
@@ -209,7 +209,7 @@ Partial Friend Class Form1
 		Call USBm_SPIMaster(0, 4, dataarray(0))
 		comb = CDec(dataarray(0) * &H100 + dataarray(1))
 		Channel6.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH6on.CheckState = 0 Then
+		If CH6on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(6, x), Color.Black)
@@ -218,7 +218,7 @@ Partial Friend Class Form1
 		End If
 		comb = CDec(dataarray(2) * &H100 + dataarray(3))
 		Channel7.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
-		If CH7on.CheckState = 0 Then
+		If CH7on.CheckState = CheckState.Unchecked Then
 			' do nothing
 		Else
 			Scope.SetPixel(x, y(7, x), Color.Black)
