@@ -114,7 +114,6 @@ Partial Friend Class Form1
 			x = 0
 			ScanControl.Text = "Stop"
 			' Load reference into Reference
-			Period = CInt(Int(Val(ScanPeriod.SelectedItem) * 1000))
 			Ref = Val(RefVolts.Text)
 			' Shows the value Val actually parsed; text that does not start with a number gives 0,
 			' and every voltage then reads 0.
@@ -147,7 +146,7 @@ Partial Friend Class Form1
 		' byte(n)*256 + byte(n+1), from 0 to 65535. Each call overwrites the buffer, so every
 		' channel must be read out before the next call. Volts = comb / 65536 * Ref; 32768 with
 		' Ref 4.096 gives 2.04800.
-		comb = CDec(dataarray(0) * &H100 + dataarray(1))
+		comb = dataarray(0) * &H100 + dataarray(1)
 		Channel0.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH0on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -160,7 +159,7 @@ Partial Friend Class Form1
 			y(0, x) = 329 - Int(comb / 200)
 			Scope.SetPixel(x, y(0, x), Color.Red)
 		End If
-		comb = CDec(dataarray(2) * &H100 + dataarray(3))
+		comb = dataarray(2) * &H100 + dataarray(3)
 		Channel1.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH1on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -169,7 +168,7 @@ Partial Friend Class Form1
 			y(1, x) = 329 - Int(comb / 200)
 			Scope.SetPixel(x, y(1, x), Color.Blue)
 		End If
-		comb = CDec(dataarray(4) * &H100 + dataarray(5))
+		comb = dataarray(4) * &H100 + dataarray(5)
 		Channel2.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH2on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -179,7 +178,7 @@ Partial Friend Class Form1
 			Scope.SetPixel(x, y(2, x), Color.Lime)
 		End If
 		Call USBm_SPIMaster(0, 6, dataarray(0))
-		comb = CDec(dataarray(0) * &H100 + dataarray(1))
+		comb = dataarray(0) * &H100 + dataarray(1)
 		Channel3.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH3on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -188,7 +187,7 @@ Partial Friend Class Form1
 			y(3, x) = 329 - Int(comb / 200)
 			Scope.SetPixel(x, y(3, x), Color.DarkOrange)
 		End If
-		comb = CDec(dataarray(2) * &H100 + dataarray(3))
+		comb = dataarray(2) * &H100 + dataarray(3)
 		Channel4.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH4on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -197,7 +196,7 @@ Partial Friend Class Form1
 			y(4, x) = 329 - Int(comb / 200)
 			Scope.SetPixel(x, y(4, x), Color.Magenta)
 		End If
-		comb = CDec(dataarray(4) * &H100 + dataarray(5))
+		comb = dataarray(4) * &H100 + dataarray(5)
 		Channel5.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH5on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -207,7 +206,7 @@ Partial Friend Class Form1
 			Scope.SetPixel(x, y(5, x), Color.Cyan)
 		End If
 		Call USBm_SPIMaster(0, 4, dataarray(0))
-		comb = CDec(dataarray(0) * &H100 + dataarray(1))
+		comb = dataarray(0) * &H100 + dataarray(1)
 		Channel6.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH6on.CheckState = CheckState.Unchecked Then
 			' do nothing
@@ -216,7 +215,7 @@ Partial Friend Class Form1
 			y(6, x) = 329 - Int(comb / 200)
 			Scope.SetPixel(x, y(6, x), Color.Yellow)
 		End If
-		comb = CDec(dataarray(2) * &H100 + dataarray(3))
+		comb = dataarray(2) * &H100 + dataarray(3)
 		Channel7.Text = Format(((CDbl(comb) / 65536) * Ref), "0.00000")
 		If CH7on.CheckState = CheckState.Unchecked Then
 			' do nothing
