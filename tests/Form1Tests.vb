@@ -1,5 +1,5 @@
-' The jobs of ../shared/jobs.md, through Form1 on the test's display and the board's stand-in
-' (stubs/libUSBm.so), whose ADC inputs are the file that USBM_ADC names.
+' Form1 as a user meets it, on the test's display, with the board's stand-in (stubs/libUSBm.so),
+' whose ADC inputs are the file that USBM_ADC names.
 Public Class Form1Tests
     Implements IDisposable
 
